@@ -1,11 +1,7 @@
 namespace mshtml {
-    using System;
     using System.Collections;
-    using System.Diagnostics.CodeAnalysis;
     using System.Reflection;
     using System.Runtime.InteropServices;
-    using System.Runtime.InteropServices.ComTypes;
-    using System.Security.Permissions;
     
     
     /// <summary>
