@@ -3,8 +3,9 @@ Imports Xunit
 Imports MobileRankingAutoUpTool.My
 
 ''' <summary>
-''' Each job from the main window, as the program joins its forms. Every dialog and message box is
-''' answered from a timer on the UI loop, so that no test waits on one.
+''' The program started, and its settings changed from the main window, as the program joins its
+''' forms. Every dialog and message box is answered from a timer on the UI loop, so that no test
+''' waits on one.
 ''' </summary>
 Public Class ProgramTests
 
@@ -43,7 +44,7 @@ Public Class ProgramTests
     End Function
 
     <Fact>
-    Public Sub A_StartOpensMainWindowWithReadMe()
+    Public Sub StartOpensMainWindowWithReadMe()
         Dim isMain As Boolean, text As String = Nothing
         OnEachTick(Function()
                        Dim main = OpenForm(Of Form1)()
@@ -60,7 +61,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub B_SettingsDialogShowsStoredValues()
+    Public Sub SettingsDialogShowsStoredValues()
         MySettings.Default.Reset()
         Dim values As Object() = Nothing
         ChangeSettings(Sub(dialog)
@@ -71,7 +72,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub C_OkSavesSwitchesMainWindowOnAndCloses()
+    Public Sub OkSavesSwitchesMainWindowOnAndCloses()
         MySettings.Default.Reset()
         Dim dialogLeft As Form2 = Nothing
         ChangeSettings(Sub(dialog)
@@ -92,7 +93,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub D_CancelClosesAndSavesNothing()
+    Public Sub CancelClosesAndSavesNothing()
         MySettings.Default.Reset()
         Dim dialogLeft As Form2 = Nothing
         ChangeSettings(Sub(dialog)
@@ -106,7 +107,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub E_StoredValueOutOfRangeIsReportedAndDialogGoesOn()
+    Public Sub StoredValueOutOfRangeIsReportedAndDialogGoesOn()
         MySettings.Default.Reset()
         MySettings.Default.SleepTime = 0
         Dim caption As String = Nothing, values As Object() = Nothing
